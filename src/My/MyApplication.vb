@@ -8,5 +8,9 @@ Namespace My
             Me.SaveMySettingsOnExit = True
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Hardware.TutorialForm
+        End Sub
     End Class
 End Namespace
