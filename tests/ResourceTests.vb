@@ -8,9 +8,9 @@ Public Class ResourceTests
     End Sub
 
     <Fact>
-    Public Sub ResourceStringsReturnsEachBitmap()
-        Assert.NotNull(Infrastructure.ResourceStrings.GetBarBitmap)
-        Assert.NotNull(Infrastructure.ResourceStrings.GetNewBarBitmap)
-        Assert.NotNull(Infrastructure.ResourceStrings.GetWindowBitmap)
+    Public Sub ResourcesReturnsEachBitmap()
+        Assert.NotNull(Infrastructure.Resources.BarBitmap)
+        Assert.NotNull(Infrastructure.Resources.NewBarBitmap)
+        Assert.NotNull(Infrastructure.Resources.WindowBitmap)
     End Sub
 End Class

@@ -46,7 +46,7 @@ Partial Class TutorialForm
         'PreviewBox
         '
         Me.PreviewBox.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.PreviewBox.Image = CType(Infrastructure.ResourceStrings.GetWindowBitmap(), System.Drawing.Image)
+        Me.PreviewBox.Image = Infrastructure.Resources.WindowBitmap
         Me.PreviewBox.Location = New System.Drawing.Point(0, 0)
         Me.PreviewBox.Name = "PictureBox1"
         Me.PreviewBox.Size = New System.Drawing.Size(510, 439)
