@@ -33,7 +33,7 @@ Partial Class TutorialForm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TutorialForm))
         Me.StyleManager = New DevComponents.DotNetBar.StyleManager(Me.components)
         Me.PreviewBox = New System.Windows.Forms.PictureBox()
-        Me.ButtonX2 = New DevComponents.DotNetBar.ButtonX()
+        Me.TutorialButton = New DevComponents.DotNetBar.ButtonX()
         CType(Me.PreviewBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -48,22 +48,22 @@ Partial Class TutorialForm
         Me.PreviewBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PreviewBox.Image = Infrastructure.Resources.WindowBitmap
         Me.PreviewBox.Location = New System.Drawing.Point(0, 0)
-        Me.PreviewBox.Name = "PictureBox1"
+        Me.PreviewBox.Name = "PreviewBox"
         Me.PreviewBox.Size = New System.Drawing.Size(510, 439)
         Me.PreviewBox.TabIndex = 0
         Me.PreviewBox.TabStop = False
         '
-        'ButtonX2
+        'TutorialButton
         '
-        Me.ButtonX2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ButtonX2.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
-        Me.ButtonX2.Location = New System.Drawing.Point(202, 378)
-        Me.ButtonX2.Name = "ButtonX2"
-        Me.ButtonX2.Size = New System.Drawing.Size(221, 30)
-        Me.ButtonX2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ButtonX2.TabIndex = 16
-        Me.ButtonX2.TabStop = False
-        Me.ButtonX2.Text = "Videolu Anlatım için Tıklayın !"
+        Me.TutorialButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.TutorialButton.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
+        Me.TutorialButton.Location = New System.Drawing.Point(202, 378)
+        Me.TutorialButton.Name = "TutorialButton"
+        Me.TutorialButton.Size = New System.Drawing.Size(221, 30)
+        Me.TutorialButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.TutorialButton.TabIndex = 16
+        Me.TutorialButton.TabStop = False
+        Me.TutorialButton.Text = "Videolu Anlatım için Tıklayın !"
         '
         'TutorialForm
         '
@@ -71,7 +71,7 @@ Partial Class TutorialForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(510, 439)
-        Me.Controls.Add(Me.ButtonX2)
+        Me.Controls.Add(Me.TutorialButton)
         Me.Controls.Add(Me.PreviewBox)
         Me.DoubleBuffered = True
         Me.EnableGlass = False
@@ -87,6 +87,6 @@ Partial Class TutorialForm
     End Sub
     Friend WithEvents StyleManager As DevComponents.DotNetBar.StyleManager
     Friend WithEvents PreviewBox As System.Windows.Forms.PictureBox
-    Private WithEvents ButtonX2 As ButtonX
+    Private WithEvents TutorialButton As ButtonX
 End Class
 End Namespace
